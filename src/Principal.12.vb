@@ -317,7 +317,7 @@ Partial Public Class Principal
             ' repainting on its own.
             ChargementNoyauCalcul.Update()
             Dim myProcess As New Process
-            myProcess.StartInfo.WorkingDirectory = Directory_Calcul
+            myProcess.StartInfo.WorkingDirectory = Directory_Calcul.Replace("\"c, IO.Path.DirectorySeparatorChar)
             myProcess.StartInfo.FileName = "dymosim.exe"
             myProcess.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
             myProcess.Start()

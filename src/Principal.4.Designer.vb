@@ -530,7 +530,7 @@ Partial Class Principal
         Me.WebBrowser1.Name = "WebBrowser1"
         Me.WebBrowser1.Size = New System.Drawing.Size(866, 635)
         Me.WebBrowser1.TabIndex = 9
-        Me.WebBrowser1.Url = New System.Uri("http:\\www.research-centre.example", System.UriKind.Absolute)
+        Me.WebBrowser1.Url = New System.Uri("http://www.research-centre.example", System.UriKind.Absolute)
         Me.PictureBox23.Image = CType(ComponentResourceManager.GetObject("PictureBox23.Image"), System.Drawing.Image)
         Me.PictureBox23.Location = New System.Drawing.Point(6, 512)
         Me.PictureBox23.Name = "PictureBox23"

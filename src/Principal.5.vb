@@ -365,7 +365,7 @@ Partial Public Class Principal
 
         ' The relative help path is resolved against the current working directory.
         If System.IO.File.Exists("OCaSim.chm") Then
-            Help.ShowHelp(Me, "OCaSim.chm", HelpNavigator.TableOfContents)
+            Help.ShowHelp(Me, "OCaSim.chm")
         Else
             MessageBox.Show("Le fichier d'aide n'a pas été trouvé.", "Aide")
         End If

@@ -25,7 +25,7 @@ Partial Public Class Principal
         Ville.Text = Project.InfoGen.Ville
         MaitreOuvrage.Text = Project.InfoGen.MaitreOuvrage
         EtudeRealiseePar.Text = Project.InfoGen.EtudeRealiseePar
-        DateTime.Text = CStr(Project.InfoGen.DateProjet)
+        DateTime.Value = Project.InfoGen.DateProjet
 
         'Onglet 'données climatiques'
         If Project.Meteo.IdStation < 1000 Then

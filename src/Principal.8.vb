@@ -7,7 +7,7 @@ Imports System.Data.SqlTypes
 Partial Public Class Principal
     Inherits System.Windows.Forms.Form
 
-    Private Sub RechercheWeb_picto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RechercheWeb_picto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechercheWeb_picto.Click
         Me.WebBrowser1.Navigate("https://maps.google.fr/maps?q=" & Ville.Text)
 
     End Sub
@@ -132,7 +132,7 @@ Partial Public Class Principal
 
     End Sub
 
-    Private Sub StationMeteo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StationMeteo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StationMeteo.SelectedIndexChanged
 
         ' Ecriture_fichier_meteo also reads SelectedIndex, so a station must be selected.
         ' SelectedIndex is -1 when none is, and Meteos(-1) is out of range.

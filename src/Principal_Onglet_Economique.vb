@@ -243,7 +243,7 @@ Partial Public Class Principal
     End If
   End Sub
 
-  Private Sub ComboNomCapteur_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub ComboNomCapteur_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboNomCapteur.SelectedIndexChanged
     If Not UpDate_Onglet_Info Then
       If ComboNomCapteur.SelectedIndex >= 0 Then
         ' Copies the collector's coefficients and unit area from Capteurs by position, then
