@@ -623,10 +623,12 @@ Partial Public Class Principal
         '
         'TabPage_réseau
         '
+        Me.TabPage_réseau.Controls.Add(Me.TabControl1)
         Me.TabPage_réseau.Location = New System.Drawing.Point(0, 0)
         Me.TabPage_réseau.Name = "TabPage_réseau"
         Me.TabPage_réseau.Size = New System.Drawing.Size(200, 100)
         Me.TabPage_réseau.TabIndex = 0
+        Me.TabPage_réseau.Text = "Réseau de chaleur"
         '
         'TabControl1
         '

@@ -54,6 +54,7 @@ Partial Class Principal
         Me.Infogen.Controls.Add(Me.TabPage_InfoGéné)
         Me.Infogen.Controls.Add(Me.TabPage_économique)
         Me.Infogen.Controls.Add(Me.TabPage_Config)
+        Me.Infogen.Controls.Add(Me.TabPage_réseau)
         Me.Infogen.Controls.Add(Me.TabPage_Resultats)
         Me.Infogen.Controls.Add(Me.TabPage_Matériel)
         Me.Infogen.Font = New System.Drawing.Font("Calibri", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
