@@ -1161,6 +1161,10 @@ Partial Public Class Principal
             Chart_ProfilDeCharge.Series(2).Points.Clear()
             Chart_ProfilDeCharge.Series(3).Points.Clear()
             Chart_ProfilDeCharge.Series(4).Points.Clear()
+            Chart_Monotone.Series(0).Points.Clear()
+            Chart_Monotone.Series(1).Points.Clear()
+            Chart_Monotone.Series(2).Points.Clear()
+            Chart_Monotone.Series(3).Points.Clear()
 
             For IndiceHeurePAC = 0 To 8760
                 ligne = Convert.ToString(IndiceHeurePAC) & " " & Convert.ToString(JourMatrice(IndiceHeurePAC)) & " " & Convert.ToString(TextMatrice(IndiceHeurePAC)) & " " & Convert.ToString(TeauFroide(IndiceHeurePAC)) & " " & Convert.ToString(TsolMatrice(IndiceHeurePAC)) & " " & Convert.ToString(EtatChauffageMatrice(IndiceHeurePAC)) & " " & Convert.ToString(TdepMatrice(IndiceHeurePAC)) & " " & Convert.ToString(TretMatrice(IndiceHeurePAC)) & " " & Convert.ToString(EcartTMatrice(IndiceHeurePAC)) & " " & Convert.ToString(PuissancePertes(IndiceHeurePAC)) & " " & Convert.ToString(PuissanceUsage(IndiceHeurePAC)) & " " & Convert.ToString(PuissanceECS(IndiceHeurePAC)) & " " & Convert.ToString(PuissanceChauffage(IndiceHeurePAC)) & " " & Convert.ToString(PuissanceReseau(IndiceHeurePAC)) & " " & Convert.ToString(DebitReseau(IndiceHeurePAC)) & " " & Convert.ToString(TretourReseauMatrice(IndiceHeurePAC))
