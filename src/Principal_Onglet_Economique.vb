@@ -270,6 +270,7 @@ Partial Public Class Principal
     If Not UpDate_Onglet_Info Then
       If ComboIsolantTuyau.SelectedIndex >= 0 Then
         Project.Solar_loop.Idisolant = ComboIsolantTuyau.SelectedIndex
+        Project.Solar_loop.NomIsolant = ComboIsolantTuyau.Text
         ' Pipe and tank insulation both take conductivity from Isolants by combo position.
         Project.Solar_loop.Kisolant = Isolants(Project.Solar_loop.Idisolant).HeatConductivity
       End If
@@ -280,6 +281,7 @@ Partial Public Class Principal
     If Not UpDate_Onglet_Info Then
       If ComboIsolantBallon.SelectedIndex >= 0 Then
         Project.Tank.Idisolant = ComboIsolantBallon.SelectedIndex
+        Project.Tank.NomIsolant = ComboIsolantBallon.Text
         Project.Tank.KisolantBal = Isolants(Project.Tank.Idisolant).HeatConductivity
       End If
     End If
