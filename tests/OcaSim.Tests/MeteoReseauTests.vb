@@ -159,7 +159,8 @@ Public Class MeteoReseauTests
                 Assert.Equal({0.03F, 0.036F, 0.227F, 0.324F}, {f.Project.Solar_loop.Kisolant, f.Project.Tank.KisolantBal, f.Project.Appoint_bois.CO2, f.Project.Appoint_gaz.CO2})
                 f.Infogen.SelectedTab = f.TabPage_réseau
                 f.Button3.PerformClick()
-                Assert.Equal({"Mousse polyuréthane", "Mousse élastomère"}, {f.ComboIsolantTuyau.Text, f.ComboIsolantBallon.Text})
+                Assert.Equal({"Mousse polyuréthane", "Mousse élastomère", "Gaz naturel", "Fioul domestique"},
+                             {f.ComboIsolantTuyau.Text, f.ComboIsolantBallon.Text, f.ComboEnergieAppoint1.Text, f.ComboEnergieAppoint2.Text})
                 Assert.Equal(3.0F, f.Project.Tank.Vbal)
                 f.DebutMaintenanceBoisMois.Text = "Février"
             End Sub)
