@@ -15,11 +15,11 @@ Partial Public Class Principal
 
     Private Sub ExportResultat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportResultat.Click
         Dim FileName As String = FileNameProject
-        ' Only the last six characters are dropped, so "abc123xyz456" becomes "abc123_Projet.xml".
-        ' A name of six characters or fewer keeps its full text before the suffix.
+        ' The extension ".ocasim" (seven characters) is dropped, so "Etude.ocasim" becomes
+        ' "Etude_Projet.xml". A name of seven characters or fewer keeps its full text before the suffix.
         Dim pos = FileName.Length
-        If pos > 6 Then
-            FileName = FileName.Remove(pos - 6, 6)
+        If pos > 7 Then
+            FileName = FileName.Remove(pos - 7, 7)
         End If
         FileName = FileName & "_Projet.xml"
         Dim objWriter As New StreamWriter(FileName)

@@ -125,6 +125,13 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Me.XValue = xValue
             Me.YValue = yValue
         End Sub
+
+        ''' <summary>The point's Y values, as the framework's DataPoint.YValues gives them.</summary>
+        Public ReadOnly Property YValues As Double()
+            Get
+                Return {YValue}
+            End Get
+        End Property
     End Class
 
 End Namespace

@@ -49,9 +49,9 @@ Module Dymosim
             Dim besoin = LectureBesoin("Besoin.txt")
 
             Dim centrale As New CentraleSolaire(parametres, meteo, besoin)
-            Dim lignes = centrale.Simuler(Valeur(parametres, "StartTime", 0),
-                                          Valeur(parametres, "StopTime", 31536000),
-                                          Valeur(parametres, "Increment", 3600))
+            Dim lignes = centrale.Simuler(ValeurObligatoire(parametres, "StartTime"),
+                                          ValeurObligatoire(parametres, "StopTime"),
+                                          ValeurObligatoire(parametres, "Increment"))
             EcriturePerformance("PerformanceSysteme.txt", lignes)
             Return 0
         Catch ex As Exception
