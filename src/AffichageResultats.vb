@@ -64,11 +64,10 @@ Partial Public Class AffichageResultats
         ' before any image is written.
         Dim chemin As String = Principal.FileNameProject
         Dim taille = chemin.Length
-        ' The last six characters of the project path are dropped before the suffix is added. A
-        ' 20-character path keeps its first 14. A path of six characters or fewer gets the suffix
-        ' added to the whole name.
-        If taille > 6 Then
-            chemin = chemin.Remove(taille - 6, 6)
+        ' The extension ".ocasim" (seven characters) is dropped before the suffix is added. A path
+        ' of seven characters or fewer gets the suffix added to the whole name.
+        If taille > 7 Then
+            chemin = chemin.Remove(taille - 7, 7)
         End If
         chemin = chemin & "_Rapport.wmf"
         ' Only the Fiche group box is captured, so the report image holds just the controls placed

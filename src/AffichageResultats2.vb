@@ -68,10 +68,10 @@ Partial Public Class AffichageResultats2
         s = Principal.FileNameProject
         Dim l As Integer
         l = s.Length
-        ' The last six characters are dropped whatever they are, so a 20-character project name
-        ' keeps its first 14 before the suffix is added. A name of six characters or fewer is kept
-        ' whole. A Nothing project name throws at the Length read above.
-        If l > 6 Then s = s.Remove(l - 6, 6)
+        ' The extension ".ocasim" (seven characters) is dropped before the suffix is added. A name
+        ' of seven characters or fewer is kept whole. A Nothing project name throws at the Length
+        ' read above.
+        If l > 7 Then s = s.Remove(l - 7, 7)
         s += "_Rapport2.wmf"
 
         ' Only the result sheet is captured, not the whole window with its menu. The capture is

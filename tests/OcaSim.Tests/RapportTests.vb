@@ -60,8 +60,8 @@ Public Class RapportTests
             End Sub)
         Dim Fermee As Boolean
         Dim m = Ouvre(r, f.AffichageRapport, Fermee)
-        Assert.Equal({"Nom de fichier : EtudeR._Rapport.wmf"}, m)
-        Assert.True(New FileInfo("EtudeR._Rapport.wmf").Length > 0)
+        Assert.Equal({"Nom de fichier : EtudeR_Rapport.wmf"}, m)
+        Assert.True(New FileInfo("EtudeR_Rapport.wmf").Length > 0)
         Assert.True(Fermee)
         Sur(Sub()
                 Assert.Equal("EtudeR", r.NomProjet.Text)
@@ -94,8 +94,8 @@ Public Class RapportTests
             End Sub)
         Dim Fermee As Boolean
         Dim m = Ouvre(r, f.AffichageRapport2, Fermee)
-        Assert.Equal({"Nom de fichier : EtudeR._Rapport2.wmf"}, m)
-        Assert.True(New FileInfo("EtudeR._Rapport2.wmf").Length > 0)
+        Assert.Equal({"Nom de fichier : EtudeR_Rapport2.wmf"}, m)
+        Assert.True(New FileInfo("EtudeR_Rapport2.wmf").Length > 0)
         Assert.True(Fermee)
         Dim Res = f.Resultat
         Sur(Sub()
