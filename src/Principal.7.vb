@@ -8,12 +8,12 @@ Partial Public Class Principal
 
     '=========================================================================
     Private Sub Change_Projet(sender As System.Object, e As System.EventArgs) _
-    Handles Azimuth.TextChanged, Slope.TextChanged
+    Handles Azimuth.TextChanged, Slope.TextChanged, NomProjet.TextChanged, Adresse1.TextChanged, Adresse2.TextChanged, _
+    Ville.TextChanged, MaitreOuvrage.TextChanged, EtudeRealiseePar.TextChanged, DateTime.ValueChanged
 
         ' Copies every input of the form into Me.Project and marks the study as changed. Nothing
-        ' happens while UpDate_Onglet_Info is True, and ChangeEtude is not set then either. Only
-        ' Azimuth and Slope edits are wired here, so the handler runs on every keystroke in those
-        ' two boxes.
+        ' happens while UpDate_Onglet_Info is True, and ChangeEtude is not set then either. The
+        ' handler runs on every keystroke in the boxes wired here.
         Dim e1 As Exception
         ' e1 and e2 are declared here because "Catch e1" and "Catch e2" below reuse existing
         ' locals and need them declared as Exception.
