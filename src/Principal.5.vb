@@ -458,6 +458,8 @@ Partial Public Class Principal
         Project.Appoint_bois.DebM = "Janvier"
         Project.Appoint_bois.FinM = "Janvier"
         Project.Appoint_bois.Eff = 0.8
+        Project.Appoint_bois.Idappoint = 0
+        Project.Appoint_bois.CO2 = Appoints(Project.Appoint_bois.Idappoint).CO2
 
         'initialisation Appoint gaz
         Project.Appoint_gaz.Pmax = 5.0
@@ -469,6 +471,8 @@ Partial Public Class Principal
         Project.Appoint_gaz.DebM = "Janvier"
         Project.Appoint_gaz.FinM = "Janvier"
         Project.Appoint_gaz.Eff = 0.9
+        Project.Appoint_gaz.Idappoint = 0
+        Project.Appoint_gaz.CO2 = Appoints(Project.Appoint_gaz.Idappoint).CO2
 
         'initialisation Réseau
         Project.Reseau.ChoixReseau = "Paramètres fixes"

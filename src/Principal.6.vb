@@ -52,10 +52,8 @@ Partial Public Class Principal
         End If
 
         'Onglet 'building'
-        ComboEnergieAppoint1.SelectedIndex = Project.Building.Appoint - 1
-        ' Appoint counts from 1 while combo indexes start at 0, so Appoint 1 selects item 0.
-        ' Appoint 0 leaves both combos with no selection, and a negative value throws.
-        ComboEnergieAppoint2.SelectedIndex = Project.Building.Appoint - 1
+        ComboEnergieAppoint1.SelectedIndex = Project.Appoint_bois.Idappoint
+        ComboEnergieAppoint2.SelectedIndex = Project.Appoint_gaz.Idappoint
 
         'Onglet 'Solar Plant' - 'Historique'
         RadioCentralise.Checked = Project.SolarPlant.Centralise
