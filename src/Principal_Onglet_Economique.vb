@@ -272,6 +272,7 @@ Partial Public Class Principal
         Project.Solar_loop.Idisolant = ComboIsolantTuyau.SelectedIndex
         ' Pipe and tank insulation both take conductivity from Isolants by combo position.
         Project.Solar_loop.Kisolant = Isolants(Project.Solar_loop.Idisolant).HeatConductivity
+        Project.Solar_loop.NomIsolant = Isolants(Project.Solar_loop.Idisolant).Material
       End If
     End If
   End Sub
@@ -281,6 +282,7 @@ Partial Public Class Principal
       If ComboIsolantBallon.SelectedIndex >= 0 Then
         Project.Tank.Idisolant = ComboIsolantBallon.SelectedIndex
         Project.Tank.KisolantBal = Isolants(Project.Tank.Idisolant).HeatConductivity
+        Project.Tank.NomIsolant = Isolants(Project.Tank.Idisolant).Material
       End If
     End If
   End Sub
