@@ -112,7 +112,7 @@ Partial Public Class Principal
             Dim writer As New System.Xml.Serialization.XmlSerializer(GetType(List(Of Capteur)))
             writer.Serialize(objWriter, Capteurs)
             objWriter.Close()
-            ChangeBallon = False
+            ChangeCapteur = False
         End If
 
     End Sub
