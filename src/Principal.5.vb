@@ -228,6 +228,7 @@ Partial Public Class Principal
                 Else  'file has not been saved already
                     'Enregistrement du projet
                     SaveFileDialog.InitialDirectory = Directory_Etudes
+                    SaveFileDialog.FileName = ""
                     ' Repeats the dialog until a name is given or the user agrees to quit without
                     ' saving. ProjectCanceled becoming False is the only other way out.
                     Do While (FileNameProject = "") And (ProjectCanceled = True)
@@ -300,6 +301,7 @@ Partial Public Class Principal
 
     Private Sub SauvegarderToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SauvegarderToolStripMenuItem2.Click
         SaveFileDialog.InitialDirectory = Directory_Etudes
+        SaveFileDialog.FileName = ""
         ' A study named in InfoGen is saved without a dialog under that name plus ".ocasim". That
         ' name is relative, so it resolves against the current working directory, not
         ' Directory_Etudes.
@@ -336,6 +338,7 @@ Partial Public Class Principal
 
         'Enregistrement du projet
         SaveFileDialog.InitialDirectory = Directory_Etudes
+        SaveFileDialog.FileName = ""
         SaveFileDialog.ShowDialog()
         FileNameProject = SaveFileDialog.FileName
         If FileNameProject <> "" Then
