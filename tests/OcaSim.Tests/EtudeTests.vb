@@ -45,7 +45,7 @@ Public Class EtudeTests
             Etude = Valeurs(f)
             f.SauvegarderToolStripMenuItem2.PerformClick()
         End Sub)
-        ' Le nom de l'étude suffit : pas de boîte, fichier <Nom>.ocasim.
+        ' Le nom suffit : pas de boîte.
         Assert.Equal(0, Boites)
         Assert.Contains("<Nom>EtudeA</Nom>", File.ReadAllText(Path.Combine(Dossier, "EtudeA.ocasim")))
         Chemin = Autre
@@ -69,10 +69,10 @@ Public Class EtudeTests
         ActionDialogue = Nothing
     End Sub
 
-    Private Declare Function XOpenDisplay Lib "libX11" (Nom As IntPtr) As IntPtr
-    Private Declare Function XInternAtom Lib "libX11" (Ecran As IntPtr, Nom As String, Existant As Boolean) As IntPtr
-    Private Declare Function XSendEvent Lib "libX11" (Ecran As IntPtr, Fenetre As IntPtr, Propager As Boolean, Masque As IntPtr, ByRef Evenement As MessageClient) As Integer
-    Private Declare Function XCloseDisplay Lib "libX11" (Ecran As IntPtr) As Integer
+    Private Declare Function XOpenDisplay Lib "libX11" (n As IntPtr) As IntPtr
+    Private Declare Function XInternAtom Lib "libX11" (d As IntPtr, n As String, e As Boolean) As IntPtr
+    Private Declare Function XSendEvent Lib "libX11" (d As IntPtr, w As IntPtr, p As Boolean, m As IntPtr, ByRef ev As MessageClient) As Integer
+    Private Declare Function XCloseDisplay Lib "libX11" (d As IntPtr) As Integer
 
     ''' <summary>XClientMessageEvent (64 bits), à la taille d'un XEvent.</summary>
     <StructLayout(LayoutKind.Explicit, Size:=192)>
@@ -266,7 +266,7 @@ Public Class EtudeTests
     Public Sub ConversionsDesPertesDuBallon()
         Dim f = Demarre()
         Dim Lus As New List(Of Single)
-        Dim Lire = Sub() Lus.AddRange({f.TextPertes_UA.Text, f.TextPertes_CE.Text, f.TextPertes_CR.Text}.Select(Function(t) Single.Parse(t, Globalization.CultureInfo.InvariantCulture)))
+        Dim Lire = Sub() Lus.AddRange({f.TextPertes_UA, f.TextPertes_CE, f.TextPertes_CR}.Select(Function(t) CSng(Val(t.Text))))
         Sur(Sub()
             f.TextVolume.Text = "0.3"
             f.RadioPertes_UA.Checked = True
