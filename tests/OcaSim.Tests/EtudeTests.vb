@@ -120,11 +120,14 @@ Public Class EtudeTests
         ' Fermer la fenêtre (WM_DELETE_WINDOW, comme un gestionnaire de fenêtres) : même question, "No".
         Dossier = NouveauDossier()
         p = Lancer(Dossier, Fenetre)
-        Dim Ecran = XOpenDisplay(IntPtr.Zero), w = New IntPtr(CLng(Fenetre))
-        Dim m As New MessageClient With {.Type = 33, .Fenetre = w, .Format = 32,
-            .Genre = XInternAtom(Ecran, "WM_PROTOCOLS", False), .Donnee = XInternAtom(Ecran, "WM_DELETE_WINDOW", False)}
-        XSendEvent(Ecran, w, False, IntPtr.Zero, m)
-        XCloseDisplay(Ecran)
+        ' Sur le fil de la fenêtre de l'hôte, pour que Xlib n'y soit pas appelé en même temps.
+        Sur(Sub()
+            Dim Ecran = XOpenDisplay(IntPtr.Zero), w = New IntPtr(CLng(Fenetre))
+            Dim m As New MessageClient With {.Type = 33, .Fenetre = w, .Format = 32,
+                .Genre = XInternAtom(Ecran, "WM_PROTOCOLS", False), .Donnee = XInternAtom(Ecran, "WM_DELETE_WINDOW", False)}
+            XSendEvent(Ecran, w, False, IntPtr.Zero, m)
+            XCloseDisplay(Ecran)
+        End Sub)
         Xdo("search --sync --name ""Enregistrer les modifications"" sleep 0.5 key Tab Return")
         Assert.True(p.WaitForExit(20000))
         Assert.Empty(Directory.GetFiles(Dossier, "*.ocasim", SearchOption.AllDirectories))
