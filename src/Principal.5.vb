@@ -228,6 +228,7 @@ Partial Public Class Principal
                 Else  'file has not been saved already
                     'Enregistrement du projet
                     SaveFileDialog.InitialDirectory = Directory_Etudes
+                    SaveFileDialog.FileName = ""
                     ' Repeats the dialog until a name is given or the user agrees to quit without
                     ' saving. ProjectCanceled becoming False is the only other way out.
                     Do While (FileNameProject = "") And (ProjectCanceled = True)
@@ -300,6 +301,7 @@ Partial Public Class Principal
 
     Private Sub SauvegarderToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SauvegarderToolStripMenuItem2.Click
         SaveFileDialog.InitialDirectory = Directory_Etudes
+        SaveFileDialog.FileName = ""
         ' A study named in InfoGen is saved without a dialog under that name plus ".ocasim". That
         ' name is relative, so it resolves against the current working directory, not
         ' Directory_Etudes.
@@ -336,6 +338,7 @@ Partial Public Class Principal
 
         'Enregistrement du projet
         SaveFileDialog.InitialDirectory = Directory_Etudes
+        SaveFileDialog.FileName = ""
         SaveFileDialog.ShowDialog()
         FileNameProject = SaveFileDialog.FileName
         If FileNameProject <> "" Then
@@ -458,6 +461,8 @@ Partial Public Class Principal
         Project.Appoint_bois.DebM = "Janvier"
         Project.Appoint_bois.FinM = "Janvier"
         Project.Appoint_bois.Eff = 0.8
+        Project.Appoint_bois.Idappoint = 0
+        Project.Appoint_bois.CO2 = Appoints(Project.Appoint_bois.Idappoint).CO2
 
         'initialisation Appoint gaz
         Project.Appoint_gaz.Pmax = 5.0
@@ -469,6 +474,8 @@ Partial Public Class Principal
         Project.Appoint_gaz.DebM = "Janvier"
         Project.Appoint_gaz.FinM = "Janvier"
         Project.Appoint_gaz.Eff = 0.9
+        Project.Appoint_gaz.Idappoint = 0
+        Project.Appoint_gaz.CO2 = Appoints(Project.Appoint_gaz.Idappoint).CO2
 
         'initialisation Réseau
         Project.Reseau.ChoixReseau = "Paramètres fixes"
