@@ -273,7 +273,6 @@ Partial Public Class Principal
         Project.Solar_loop.NomIsolant = ComboIsolantTuyau.Text
         ' Pipe and tank insulation both take conductivity from Isolants by combo position.
         Project.Solar_loop.Kisolant = Isolants(Project.Solar_loop.Idisolant).HeatConductivity
-        Project.Solar_loop.NomIsolant = Isolants(Project.Solar_loop.Idisolant).Material
       End If
     End If
   End Sub
@@ -284,7 +283,6 @@ Partial Public Class Principal
         Project.Tank.Idisolant = ComboIsolantBallon.SelectedIndex
         Project.Tank.NomIsolant = ComboIsolantBallon.Text
         Project.Tank.KisolantBal = Isolants(Project.Tank.Idisolant).HeatConductivity
-        Project.Tank.NomIsolant = Isolants(Project.Tank.Idisolant).Material
       End If
     End If
   End Sub
