@@ -90,6 +90,9 @@ Public Class EtudeTests
         Return p.StandardOutput.ReadToEnd.Trim
     End Function
 
+    ''' <summary>Programmes lancés par un test, arrêtés à sa fin même s'il échoue.</summary>
+    Private Shared Lances As New List(Of Process)
+
     ''' <summary>Lance le programme comme son propre processus, puis tape un nom d'étude.</summary>
     Private Shared Function Lancer(Dossier As String, ByRef Fenetre As String) As Process
         File.WriteAllText(Path.Combine(Dossier, "Calcul", "dsres.mat"), "reste du moteur")
@@ -98,6 +101,7 @@ Public Class EtudeTests
         Dim i As New ProcessStartInfo("mono", """" & Path.Combine(Dossier, "OcaSim.exe") & """") With {.UseShellExecute = False, .WorkingDirectory = Dossier}
         i.EnvironmentVariables("MONO_IOMAP") = "all"
         Dim p = Process.Start(i)
+        Lances.Add(p)
         Fenetre = Xdo("search --sync --onlyvisible --name ""^OCaSim SDH""").Split(CChar(vbLf)).First
         Threading.Thread.Sleep(1500)
         Xdo("mousemove --window " & Fenetre & " 238 88 click 1 sleep 0.3 type Q")
@@ -106,6 +110,16 @@ Public Class EtudeTests
 
     <Fact>
     Public Sub QuitterEtFermerLaFenetre()
+        Try
+            QuitterEtFermer()
+        Finally
+            For Each p In Lances.Where(Function(x) Not x.HasExited)
+                p.Kill()
+            Next
+        End Try
+    End Sub
+
+    Private Sub QuitterEtFermer()
         ' Fichier > Quitter : "Yes", puis un nom dans la boîte d'enregistrement.
         Dim Dossier = NouveauDossier(), Fenetre = ""
         Dim p = Lancer(Dossier, Fenetre)
