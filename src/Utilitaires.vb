@@ -476,7 +476,7 @@ Module Utilitaires
 
         Dim bm As New Bitmap(ctrl.Width, ctrl.Height)
         ctrl.DrawToBitmap(bm, New Rectangle(0, 0, ctrl.Width, ctrl.Height))
-        bm.Save(fileName, System.Drawing.Imaging.ImageFormat.Wmf)
+        bm.Save(fileName.Replace("\"c, IO.Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Wmf)
 
     End Sub
 

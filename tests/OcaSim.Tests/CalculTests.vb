@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class CalculTests
 
-    Private Shared Function Controles(ByVal c As Control) As IEnumerable(Of Control)
+    Friend Shared Function Controles(ByVal c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Controles(x)))
     End Function
 

@@ -24,6 +24,20 @@ Public Class RapportTests
         Return f
     End Function
 
+    ''' <summary>"Sauvegarder sous..." : le nom tapé dans la boîte, qui s'ouvre sur Etudes\, puis valider.</summary>
+    Private Sub SauveeSous(ByVal f As Principal)
+        ActionDialogue = Sub(d)
+                             Dim Nom = CalculTests.Controles(d).OfType(Of ComboBox).First(Function(c) c.GetType Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
+                             Nom.Text = "EtudeR.ocasim"
+                             CType(d.AcceptButton, Button).PerformClick()
+                         End Sub
+        Try
+            Sur(Sub() f.SauvergarderSousToolStripMenuItem.PerformClick())
+        Finally
+            ActionDialogue = Nothing
+        End Try
+    End Sub
+
     ''' <summary>
     ''' Ouvre la fiche par son bouton ; une fois affichée, clique dans sa barre de menus
     ''' "Créer une image de la fiche" puis "Fermer la fiche". Rend les messages et si elle s'est fermée.
@@ -52,7 +66,7 @@ Public Class RapportTests
     <Fact>
     Public Sub RapportOuvreRempliEtEcritSonImage()
         Dim f = Calculee()
-        Sur(Sub() f.SauvegarderToolStripMenuItem2.PerformClick())
+        SauveeSous(f)
         Dim r As AffichageResultats = Nothing
         Sur(Sub()
                 OcaSim.My.MyProject.Forms.m_AffichageResultats = Nothing
@@ -60,8 +74,9 @@ Public Class RapportTests
             End Sub)
         Dim Fermee As Boolean
         Dim m = Ouvre(r, f.AffichageRapport, Fermee)
-        Assert.Equal({"Nom de fichier : EtudeR_Rapport.wmf"}, m)
-        Assert.True(New FileInfo("EtudeR_Rapport.wmf").Length > 0)
+        Dim Image = Path.Combine(Environment.CurrentDirectory, "Etudes", "EtudeR_Rapport.wmf")
+        Assert.Equal({"Nom de fichier : " & f.Directory_Etudes & "EtudeR_Rapport.wmf"}, m)
+        Assert.True(New FileInfo(Image).Length > 0)
         Assert.True(Fermee)
         Sur(Sub()
                 Assert.Equal("EtudeR", r.NomProjet.Text)
@@ -86,7 +101,7 @@ Public Class RapportTests
     <Fact>
     Public Sub RapportComplementaireOuvreRempliEtEcritSonImage()
         Dim f = Calculee()
-        Sur(Sub() f.SauvegarderToolStripMenuItem2.PerformClick())
+        SauveeSous(f)
         Dim r As AffichageResultats2 = Nothing
         Sur(Sub()
                 OcaSim.My.MyProject.Forms.m_AffichageResultats2 = Nothing
@@ -94,8 +109,9 @@ Public Class RapportTests
             End Sub)
         Dim Fermee As Boolean
         Dim m = Ouvre(r, f.AffichageRapport2, Fermee)
-        Assert.Equal({"Nom de fichier : EtudeR_Rapport2.wmf"}, m)
-        Assert.True(New FileInfo("EtudeR_Rapport2.wmf").Length > 0)
+        Dim Image = Path.Combine(Environment.CurrentDirectory, "Etudes", "EtudeR_Rapport2.wmf")
+        Assert.Equal({"Nom de fichier : " & f.Directory_Etudes & "EtudeR_Rapport2.wmf"}, m)
+        Assert.True(New FileInfo(Image).Length > 0)
         Assert.True(Fermee)
         Dim Res = f.Resultat
         Sur(Sub()
