@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class CalculTests
 
-    Friend Shared Function Controles(ByVal c As Control) As IEnumerable(Of Control)
+    Private Shared Function Controles(ByVal c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Controles(x)))
     End Function
 
@@ -16,16 +16,21 @@ Public Class CalculTests
             Lignes.Add(h & ";75;45;" & CInt(3000 + 2000 * Math.Cos(2 * Math.PI * h / 8760)))
         Next
         File.WriteAllLines(Fichier, Lignes)
+        ChoisirFichier(Fichier, Sub() f.Button_SelectionnerFichierBesoin.PerformClick())
+        Assert.Equal(Fichier, f.ReadFileNameBesoin)
+    End Sub
+
+    ''' <summary>Lance l'action ; la boîte de fichier qu'elle ouvre reçoit ce nom, puis est validée.</summary>
+    Friend Shared Sub ChoisirFichier(ByVal Fichier As String, ByVal action As Action)
         ActionDialogue = Sub(d)
                              Controles(d).OfType(Of ComboBox).First(Function(c) c.Text = "").Text = Fichier
                              CType(d.AcceptButton, Button).PerformClick()
                          End Sub
         Try
-            Sur(Sub() f.Button_SelectionnerFichierBesoin.PerformClick())
+            Sur(action)
         Finally
             ActionDialogue = Nothing
         End Try
-        Assert.Equal(Fichier, f.ReadFileNameBesoin)
     End Sub
 
     Private Shared Function Calcule(ByVal f As Principal) As List(Of String)

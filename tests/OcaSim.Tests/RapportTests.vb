@@ -24,18 +24,9 @@ Public Class RapportTests
         Return f
     End Function
 
-    ''' <summary>"Sauvegarder sous..." : le nom tapé dans la boîte, qui s'ouvre sur Etudes\, puis valider.</summary>
+    ''' <summary>"Sauvegarder sous..." : le nom tapé dans la boîte, qui s'ouvre sur Etudes\.</summary>
     Private Sub SauveeSous(ByVal f As Principal)
-        ActionDialogue = Sub(d)
-                             Dim Nom = CalculTests.Controles(d).OfType(Of ComboBox).First(Function(c) c.GetType Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
-                             Nom.Text = "EtudeR.ocasim"
-                             CType(d.AcceptButton, Button).PerformClick()
-                         End Sub
-        Try
-            Sur(Sub() f.SauvergarderSousToolStripMenuItem.PerformClick())
-        Finally
-            ActionDialogue = Nothing
-        End Try
+        CalculTests.ChoisirFichier("EtudeR.ocasim", Sub() f.SauvergarderSousToolStripMenuItem.PerformClick())
     End Sub
 
     ''' <summary>
