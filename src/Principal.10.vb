@@ -1190,7 +1190,7 @@ Partial Public Class Principal
 
         '-----Monotone de puissance
 
-        Array.Sort(PuissanceReseauTriee)
+        Array.Sort(PuissanceReseauTriee, 0, 8761)
 
         ' For each sorted total, this finds an hour with the same total so the four components can
         ' be plotted in the same order. When several hours tie, the last match wins. The scan

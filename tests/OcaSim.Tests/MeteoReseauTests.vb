@@ -246,6 +246,12 @@ Public Class MeteoReseauTests
                         Assert.Equal(If(g Is f.Chart_BilansMensuels, 12, 8761), s.Points.Count)
                     Next
                 Next
+                ' La monotone part (abscisse 0) de la plus forte puissance du réseau de l'année.
+                Dim Pointe = 0.0
+                For Each s In f.Chart_Monotone.Series
+                    Pointe += s.Points(8760).YValues(0)
+                Next
+                Assert.Equal(Reseau.Skip(1).Max(Function(l) Nb(l(13))), Pointe, 0.01)
             End Sub)
     End Sub
 
