@@ -212,15 +212,15 @@ Partial Public Class Principal
             ElseIf DebutMaintenanceBoisMois.SelectedIndex = FinMaintenanceBoisMois.SelectedIndex Then
                 If DebutMaintenanceBoisJour.SelectedIndex > FinMaintenanceBoisJour.SelectedIndex Then
                     MessageBox.Show("Date de fin antérieure à la date de début", "Alerte")
-                    DebutMaintenanceBoisMois.Text = "Janvier"
+                    DebutMaintenanceBoisJour.Text = "1"
                 End If
             End If
         End If
     End Sub
 
     ''' <summary>
-    ''' Same month check for the wood end date. On an order conflict it still resets the start
-    ''' month, not the end month it was called for.
+    ''' Same month check for the wood end date. On an order conflict it still moves the start,
+    ''' not the end it was called for.
     ''' </summary>
     Private Sub FinMaintenanceBoisMois_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FinMaintenanceBoisMois.SelectedIndexChanged
 
@@ -262,7 +262,7 @@ Partial Public Class Principal
             ElseIf DebutMaintenanceBoisMois.SelectedIndex = FinMaintenanceBoisMois.SelectedIndex Then
                 If DebutMaintenanceBoisJour.SelectedIndex > FinMaintenanceBoisJour.SelectedIndex Then
                     MessageBox.Show("Date de fin antérieure à la date de début", "Alerte")
-                    DebutMaintenanceBoisMois.Text = "Janvier"
+                    DebutMaintenanceBoisJour.Text = "1"
                 End If
             End If
         End If
@@ -309,14 +309,14 @@ Partial Public Class Principal
             ElseIf DebutMaintenanceGazMois.SelectedIndex = FinMaintenanceGazMois.SelectedIndex Then
                 If DebutMaintenanceGazJour.SelectedIndex > FinMaintenanceGazJour.SelectedIndex Then
                     MessageBox.Show("Date de fin antérieure à la date de début", "Alerte")
-                    DebutMaintenanceGazMois.Text = "Janvier"
+                    DebutMaintenanceGazJour.Text = "1"
                 End If
             End If
         End If
     End Sub
 
     ''' <summary>
-    ''' Gas end month. As with wood, an order conflict moves the start month to January.
+    ''' Gas end month. As with wood, an order conflict moves the start.
     ''' </summary>
     Private Sub FinMaintenanceGazMois_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FinMaintenanceGazMois.SelectedIndexChanged
 
@@ -356,7 +356,7 @@ Partial Public Class Principal
             ElseIf DebutMaintenanceGazMois.SelectedIndex = FinMaintenanceGazMois.SelectedIndex Then
                 If DebutMaintenanceGazJour.SelectedIndex > FinMaintenanceGazJour.SelectedIndex Then
                     MessageBox.Show("Date de fin antérieure à la date de début", "Alerte")
-                    DebutMaintenanceGazMois.Text = "Janvier"
+                    DebutMaintenanceGazJour.Text = "1"
                 End If
             End If
         End If

@@ -277,6 +277,14 @@ Public Class EtudeTests
         Assert.Equal({"1", "Février", "31", "Janvier", "Janvier", "Février", "1", "Juin"},
             {f.ReseauDebJ.Text, f.ReseauDebM.Text, f.ReseauFinJ.Text, f.ReseauFinM.Text, f.DebutMaintenanceBoisMois.Text,
              f.FinMaintenanceBoisMois.Text, f.FinMaintenanceGazJour.Text, f.FinMaintenanceGazMois.Text})
+        ' Fin ramenée au même mois que le début, avant son jour : le début revient au 1er.
+        m = Sur(Sub()
+            f.FinMaintenanceBoisJour.Text = "10"
+            f.DebutMaintenanceBoisJour.Text = "20"
+            f.FinMaintenanceBoisMois.Text = "Janvier"
+        End Sub)
+        Assert.Equal({"Date de fin antérieure à la date de début"}, m)
+        Assert.Equal("1 Janvier 10 Janvier", String.Join(" ", f.DebutMaintenanceBoisJour.Text, f.DebutMaintenanceBoisMois.Text, f.FinMaintenanceBoisJour.Text, f.FinMaintenanceBoisMois.Text))
     End Sub
 
     <Fact>
