@@ -253,7 +253,7 @@ Partial Public Class Principal
 
     ''' <summary>
     ''' Saves the project as XML, writes dsin.txt, clears old results, prepares the weather file,
-    ''' runs dymosim.exe and waits for it, then displays the results.
+    ''' runs dymosim.exe and waits for it, then displays the results if it exited with code 0.
     ''' </summary>
     Private Sub CalculsDymola(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
@@ -316,47 +316,50 @@ Partial Public Class Principal
             ' Update paints the label now, because the wait loop below keeps the form from
             ' repainting on its own.
             ChargementNoyauCalcul.Update()
-            Dim myProcess As New Process
-            myProcess.StartInfo.WorkingDirectory = Directory_Calcul.Replace("\"c, IO.Path.DirectorySeparatorChar)
-            myProcess.StartInfo.FileName = "dymosim.exe"
-            myProcess.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
-            myProcess.Start()
-            Dim dymoSimID As Integer = myProcess.Id
+            Using myProcess As New Process
+                myProcess.StartInfo.WorkingDirectory = Directory_Calcul.Replace("\"c, IO.Path.DirectorySeparatorChar)
+                myProcess.StartInfo.FileName = "dymosim.exe"
+                myProcess.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
+                myProcess.Start()
+                Dim dymoSimID As Integer = myProcess.Id
 
-            ProgressBar1.Visible = True
-            ProgressBar1.Value = 0
-            ' This loop holds the form's thread until the engine exits, so nothing repaints except
-            ' through the explicit Update calls.
-            Do While (Not (myProcess.HasExited))
+                ProgressBar1.Visible = True
+                ProgressBar1.Value = 0
+                ' This loop holds the form's thread until the engine exits, so nothing repaints except
+                ' through the explicit Update calls.
+                Do While (Not (myProcess.HasExited))
 
-                System.Threading.Thread.Sleep(1000)
+                    System.Threading.Thread.Sleep(1000)
 
-                ' ProgressBar.Value is an Integer, so adding 2.5 rounds half to even: 0 becomes 2
-                ' and 2 becomes 4. The bar therefore advances by 2 each second and wraps to 0 when
-                ' it reaches 100, after 50 seconds.
-                ProgressBar1.Value += 2.5
-                If ProgressBar1.Value > 98 Then
-                    ProgressBar1.Value = 0
+                    ' ProgressBar.Value is an Integer, so adding 2.5 rounds half to even: 0 becomes 2
+                    ' and 2 becomes 4. The bar therefore advances by 2 each second and wraps to 0 when
+                    ' it reaches 100, after 50 seconds.
+                    ProgressBar1.Value += 2.5
+                    If ProgressBar1.Value > 98 Then
+                        ProgressBar1.Value = 0
+                    End If
+                    ProgressBar1.Update()
+                Loop
+
+                If (myProcess.HasExited) Then
+                    valueDymola = myProcess.ExitCode
+                    ProgressBar1.Visible = False
+                    ChargementNoyauCalcul.Visible = False
                 End If
-                ProgressBar1.Update()
-            Loop
-
-            If (myProcess.HasExited) Then
-                valueDymola = myProcess.ExitCode
-                ProgressBar1.Visible = False
-                ChargementNoyauCalcul.Visible = False
-            End If
+            End Using
            
         Else
             MessageBox.Show("Le fichier dymosim.exe n'a pas été trouvé.", "Fin de la simulation")
            
         End If
 
-        ' This runs on both branches, including when dymosim.exe was not found.
-        Affichage_resultats_DYMOLA()
-        ' NoyauCalcul is set after the results are loaded and before the economic calculation.
-        NoyauCalcul = "DYMOLA"
-        Calculs_Economiques()
+        ' This runs only when the engine ran and exited with code 0.
+        If valueDymola = 0 Then
+            Affichage_resultats_DYMOLA()
+            ' NoyauCalcul is set after the results are loaded and before the economic calculation.
+            NoyauCalcul = "DYMOLA"
+            Calculs_Economiques()
+        End If
         EffaceFichiersInutiles()
 
     End Sub

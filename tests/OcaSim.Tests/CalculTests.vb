@@ -121,9 +121,9 @@ Public Class CalculTests
         File.Delete(Path.Combine(Dossier, "Calcul", "dymosim.exe"))
         Dim f = Demarre(Dossier)
         ChoisirBesoin(f)
-        ' Le message du code, puis l'affichage de résultats vides (0/0) lève une exception.
-        Record.Exception(Sub() Calcule(f))
-        Assert.Contains("Le fichier dymosim.exe n'a pas été trouvé.", Messages)
+        ' Le message du code, et aucun résultat n'est lu.
+        Assert.Equal({"Le fichier dymosim.exe n'a pas été trouvé."}, Calcule(f))
+        Assert.False(f.AffichageRapport.Enabled)
     End Sub
 
     <Fact>
