@@ -293,9 +293,9 @@ Partial Public Class Principal
 
             ProgressBar1.Visible = False
             ChargementNoyauCalcul.Visible = False
+            ' Results are cleared only when a study has been loaded.
+            Effacage_resultats()
         End If
-        ' Results are cleared even when the open dialog is cancelled.
-        Effacage_resultats()
 
     End Sub
 
@@ -303,11 +303,10 @@ Partial Public Class Principal
         SaveFileDialog.InitialDirectory = Directory_Etudes
         SaveFileDialog.FileName = ""
         ' A study named in InfoGen is saved without a dialog under that name plus ".ocasim". That
-        ' name is relative, so it resolves against the current working directory, not
-        ' Directory_Etudes.
+        ' file is placed in Directory_Etudes.
         If FileNameProject = "" Then
             If Project.InfoGen.Nom <> "" Then
-                FileNameProject = Project.InfoGen.Nom & ".ocasim"
+                FileNameProject = Directory_Etudes & Project.InfoGen.Nom & ".ocasim"
             Else
                 SaveFileDialog.ShowDialog()
                 FileNameProject = SaveFileDialog.FileName

@@ -107,9 +107,9 @@ Public Class CalculTests
                                f.SauvegarderToolStripMenuItem2.PerformClick()
                                f.ExportResultat.PerformClick()
                            End Sub)
-        Assert.Equal("Nom de fichier : Essai_Projet.xml", Assert.Single(Messages))
+        Assert.Equal("Nom de fichier : " & f.Directory_Etudes & "Essai_Projet.xml", Assert.Single(Messages))
         Dim Xml As New Xml.XmlDocument
-        Xml.Load(Path.Combine(Environment.CurrentDirectory, "Essai_Projet.xml"))
+        Xml.Load(Path.Combine(Environment.CurrentDirectory, "Etudes", "Essai_Projet.xml"))
         Assert.Equal("Essai", Xml.SelectSingleNode("/ProjectResultat/Project/InfoGen/Nom").InnerText)
         Assert.Equal(f.Resultat.LCOE, CSng(Xml.SelectSingleNode("/ProjectResultat/Resultat/LCOE").InnerText))
         Assert.Equal(Annee(f, 2), Math.Round(CDbl(Xml.SelectSingleNode("/ProjectResultat/Resultat/Energie_solaire_Utile/*[12]").InnerText)))

@@ -47,7 +47,7 @@ Public Class EtudeTests
         End Sub)
         ' Le nom suffit : pas de boîte.
         Assert.Equal(0, Boites)
-        Assert.Contains("<Nom>EtudeA</Nom>", File.ReadAllText(Path.Combine(Dossier, "EtudeA.ocasim")))
+        Assert.Contains("<Nom>EtudeA</Nom>", File.ReadAllText(Path.Combine(Dossier, "Etudes", "EtudeA.ocasim")))
         Chemin = Autre
         Sur(Sub() f.SauvergarderSousToolStripMenuItem.PerformClick())
         Assert.Contains("<Nombre>55</Nombre>", File.ReadAllText(Autre))
