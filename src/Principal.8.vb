@@ -157,6 +157,7 @@ Partial Public Class Principal
         FileName = Directory_Calcul & "Meteo.txt"
         If MessageMeteo <> "OK" Then
             MessageBox.Show("Erreur de lecture du fichier meteo: " & MessageMeteo)
+            Exit Sub
         End If
         ' False overwrites any existing Meteo.txt. Encoding.Default is the system ANSI code page.
         Using outputfile As New System.IO.StreamWriter(FileName, False, System.Text.Encoding.Default)
@@ -201,6 +202,7 @@ Partial Public Class Principal
         WriteFileNameBesoin = Directory_Calcul & "Besoin.txt"
         If Message <> "OK" Then
             MessageBox.Show("Erreur de lecture du fichier besoin: " & Message)
+            Exit Sub
         End If
 
         ' Besoin.txt is overwritten on each call.
