@@ -81,8 +81,12 @@ Partial Public Class Principal
     Fonds_Propre = Investissement_avec_Aide - Project.DonneesEco.FondPropre
     ' Constant loan payment P·r/(1-(1+r)^-n), with r = TauxEmprunt/100 and n = DureeAnalyseEco.
     ' For P = 100000, r = 0.05 and n = 20: (1.05)^-20 ≈ 0.377, so the payment is 5000/0.623 ≈ 8024
-    ' per year. A zero rate gives 0/0, which is NaN for Single.
-    Fonds_Emprunte = Fonds_Propre * Project.DonneesEco.TauxEmprunt / 100 / (1 - ((1 + (Project.DonneesEco.TauxEmprunt / 100)) ^ (-Project.DonneesEco.DureeAnalyseEco)))
+    ' per year. A zero rate uses the limit of this formula, the straight repayment P/n.
+    If Project.DonneesEco.TauxEmprunt = 0 Then
+      Fonds_Emprunte = Fonds_Propre / Project.DonneesEco.DureeAnalyseEco
+    Else
+      Fonds_Emprunte = Fonds_Propre * Project.DonneesEco.TauxEmprunt / 100 / (1 - ((1 + (Project.DonneesEco.TauxEmprunt / 100)) ^ (-Project.DonneesEco.DureeAnalyseEco)))
+    End If
 
 
     'Calculs pour la première année.

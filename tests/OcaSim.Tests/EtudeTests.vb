@@ -338,6 +338,12 @@ Public Class EtudeTests
         Assert.Equal((6000 + 33000 + 520 + 520 / 1.1) / (100 + 100 / 1.1), f.Resultat.LCOE, 1)
         Assert.Equal(80 * 11.63, f.Resultat.AideParTEP, 1)
         Assert.Equal({"52", "16", "36", "209"}, {f.ECO_InvestHorsAide.Text, f.ECO_AideTotale.Text, f.ECO_InvestAvecAide.Text, f.ECO_LCOE.Text})
+        ' Emprunt à taux nul : 30000 remboursés en 2 annuités de 15000.
+        Sur(Sub()
+            f.Project.DonneesEco.TauxEmprunt = 0
+            GetType(Principal).GetMethod("Calculs_Economiques", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
+        End Sub)
+        Assert.Equal((6000 + 15000 + 15000 / 1.1 + 520 + 520 / 1.1) / (100 + 100 / 1.1), f.Resultat.LCOE, 1)
     End Sub
 
 End Class
