@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Aide (job 6) : le menu et les images d'aide ouvrent OCaSim.chm par MONO_HELP_VIEWER, ici
+''' Aide : le menu et les images d'aide ouvrent OCaSim.chm par MONO_HELP_VIEWER, ici
 ''' xchm-aide.exe du dossier de lancement comme au démarrage ; un faux xchm relève ce qu'il reçoit.
 ''' </summary>
 Public Class AideTests

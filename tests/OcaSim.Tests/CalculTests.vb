@@ -1,6 +1,5 @@
 ''' <summary>
-''' "Lancement du Calcul" (job 17), onglet économique (job 18) et "Export Résultat en XML"
-''' (job 21), depuis le formulaire du programme, sur la météo livrée et un fichier besoin écrit ici.
+''' "Lancement du Calcul", onglet économique et "Export Résultat en XML", depuis le formulaire du programme, sur la météo livrée et un fichier besoin écrit ici.
 ''' </summary>
 Public Class CalculTests
 

@@ -46,7 +46,7 @@ Public Class MeteoReseauTests
     End Function
 
     <Fact>
-    Public Sub Job8_StationMeteo()
+    Public Sub ChoixStationMeteo()
         Dim f = Demarre()
         Dim Source = Marseille()
         File.Delete(Calcul("Meteo.txt"))
@@ -63,7 +63,7 @@ Public Class MeteoReseauTests
     End Sub
 
     <Fact>
-    Public Sub Job9_FichierMeteo()
+    Public Sub FichierMeteoExterne()
         Dim f = Demarre()
         Choisir(FichierMeteo("45.78"))
         Assert.Empty(Sur(Sub()
@@ -103,7 +103,7 @@ Public Class MeteoReseauTests
     End Sub
 
     <Fact>
-    Public Sub Job11_Capteurs()
+    Public Sub Capteurs()
         Dim f = Demarre()
         Sur(Sub()
                 f.Infogen.SelectedTab = f.TabPage_Config
@@ -132,7 +132,7 @@ Public Class MeteoReseauTests
     End Sub
 
     <Fact>
-    Public Sub Job12_DimensionnementBoucle()
+    Public Sub DimensionnementBoucle()
         Dim f = Demarre()
         Sur(Sub()
                 f.Infogen.SelectedTab = f.TabPage_Config
@@ -144,7 +144,7 @@ Public Class MeteoReseauTests
     End Sub
 
     <Fact>
-    Public Sub Job13_IsolantsBallonAppoints()
+    Public Sub IsolantsBallonAppoints()
         Dim f = Demarre()
         Sur(Sub()
                 f.Infogen.SelectedTab = f.TabPage_Config
@@ -169,7 +169,7 @@ Public Class MeteoReseauTests
     End Sub
 
     <Fact>
-    Public Sub Job14_DonneesReseauEtTotaux()
+    Public Sub DonneesReseauEtTotaux()
         Dim f = Demarre()
         Sur(Sub()
                 f.Infogen.SelectedTab = f.TabPage_réseau
@@ -226,7 +226,7 @@ Public Class MeteoReseauTests
     End Sub
 
     <Fact>
-    Public Sub Job15_FichierReseau()
+    Public Sub FichierReseau()
         Dim f = Demarre()
         Sur(Sub()
                 f.Infogen.SelectedTab = f.TabPage_réseau
@@ -284,7 +284,7 @@ Public Class MeteoReseauTests
     End Sub
 
     <Fact>
-    Public Sub Job16_FichierBesoinLuParLeCalcul()
+    Public Sub FichierBesoinLuParLeCalcul()
         Dim f = Demarre()
         Dim Nom = Path.Combine(Path.GetTempPath, "besoin-" & Guid.NewGuid.ToString("N") & ".txt")
         File.WriteAllText(Nom, "Besoin d'essai" & vbLf & "Heure;Tdep;Tret;Debit" & vbLf & String.Join(vbLf, Enumerable.Range(0, 8761).Select(Function(h) h & ";75;45;" & (h Mod 7 + 1))))

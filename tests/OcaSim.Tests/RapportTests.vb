@@ -1,5 +1,5 @@
 ''' <summary>
-''' Les deux fiches de rapport (jobs 19 et 20) : ouvertes par leurs boutons après un calcul sur une
+''' Les deux fiches de rapport : ouvertes par leurs boutons après un calcul sur une
 ''' étude sauvegardée, remplies depuis Principal, image de la fiche, fermeture ; refus sans étude.
 ''' </summary>
 Public Class RapportTests
