@@ -244,7 +244,7 @@ Partial Public Class Principal
         Finally
             ' Disposing in Finally flushes and closes the file even when a line above throws.
             If sw IsNot Nothing Then
-                DirectCast(sw, IDisposable).Dispose()
+                sw.Dispose()
             End If
         End Try
 
