@@ -321,7 +321,6 @@ Partial Public Class Principal
                 myProcess.StartInfo.FileName = "dymosim.exe"
                 myProcess.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
                 myProcess.Start()
-                Dim dymoSimID As Integer = myProcess.Id
 
                 ProgressBar1.Visible = True
                 ProgressBar1.Value = 0
@@ -365,9 +364,6 @@ Partial Public Class Principal
     End Sub
 
     Private Sub Dymola_Generation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Dymola_Generation.Click
-        Dim Enregistrement As Boolean
-
-        Enregistrement = True
         ' The demand file is written before the calculation starts.
         Ecriture_fichier_besoin(ReadFileNameBesoin)
 

@@ -26,7 +26,7 @@ Module Utilitaires
         Dim DataLine As String
         Dim DataChar As Char
         Dim OneField As String
-        Dim i, j As Integer
+        Dim i As Integer
         Dim longueur As Integer
         Dim index As Integer
         Dim ligne As Integer
@@ -155,7 +155,6 @@ Module Utilitaires
         Dim DataLine As String
         Dim DataChar As Char
         Dim OneField As String
-        Dim i, j As Integer
         Dim longueur As Integer
         Dim index As Integer
         Dim ligne As Integer
