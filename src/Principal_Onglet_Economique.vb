@@ -25,7 +25,7 @@ Partial Public Class Principal
     Dim Cout_Assuran_Gest_Annuel(100) As Single
     Dim Cout_Tot_Annuel(100) As Single
     Dim Investissement_Centrale As Single, Investissement_Stockage As Single
-    Dim Total_Investissement As Single, Total_Aide As Single, Investissement_avec_Aide As Single, Fonds_Emprunte As Single, Fonds_Propre As Single
+    Dim Total_Investissement As Single, Total_Aide As Single, Investissement_avec_Aide As Single, Remboursement_Annuel As Single, Capital_Emprunte As Single
     Dim Annuite_Constante As Single
 
     Dim Total_Energie_Utile As Single
@@ -42,8 +42,8 @@ Partial Public Class Principal
     Total_Investissement = 0
     Total_Aide = 0
     Investissement_avec_Aide = 0
-    Fonds_Propre = 0
-    Fonds_Emprunte = 0
+    Capital_Emprunte = 0
+    Remboursement_Annuel = 0
     Annuite_Constante = 0
 
     For i = 0 To 100
@@ -78,14 +78,14 @@ Partial Public Class Principal
     Investissement_avec_Aide = Total_Investissement - Total_Aide
     ' This is the amount left after aid minus the FondPropre input. It is the principal of the
     ' loan annuity computed on the next line.
-    Fonds_Propre = Investissement_avec_Aide - Project.DonneesEco.FondPropre
+    Capital_Emprunte = Investissement_avec_Aide - Project.DonneesEco.FondPropre
     ' Constant loan payment P·r/(1-(1+r)^-n), with r = TauxEmprunt/100 and n = DureeAnalyseEco.
     ' For P = 100000, r = 0.05 and n = 20: (1.05)^-20 ≈ 0.377, so the payment is 5000/0.623 ≈ 8024
     ' per year. A zero rate uses the limit of this formula, the straight repayment P/n.
     If Project.DonneesEco.TauxEmprunt = 0 Then
-      Fonds_Emprunte = Fonds_Propre / Project.DonneesEco.DureeAnalyseEco
+      Remboursement_Annuel = Capital_Emprunte / Project.DonneesEco.DureeAnalyseEco
     Else
-      Fonds_Emprunte = Fonds_Propre * Project.DonneesEco.TauxEmprunt / 100 / (1 - ((1 + (Project.DonneesEco.TauxEmprunt / 100)) ^ (-Project.DonneesEco.DureeAnalyseEco)))
+      Remboursement_Annuel = Capital_Emprunte * Project.DonneesEco.TauxEmprunt / 100 / (1 - ((1 + (Project.DonneesEco.TauxEmprunt / 100)) ^ (-Project.DonneesEco.DureeAnalyseEco)))
     End If
 
 
@@ -93,7 +93,7 @@ Partial Public Class Principal
     Valeur_Actualisee_Energie(0) = (Resultat.Energie_solaire_Utile(11) * ((1 + (Project.DonneesEco.TauxActualisation / 100)) ^ (0)))
     ' The loan payment is discounted with TauxActualisation, the same rate used for energy and
     ' operating costs, not with TauxEmprunt.
-    Annuite(0) = Fonds_Emprunte * ((1 + (Project.DonneesEco.TauxActualisation / 100)) ^ (0))
+    Annuite(0) = Remboursement_Annuel * ((1 + (Project.DonneesEco.TauxActualisation / 100)) ^ (0))
 
     ' Every year is based on element 11 of Energie_solaire_Utile. Solar output is therefore the
     ' same each year; only discounting changes its present value.
@@ -121,7 +121,7 @@ Partial Public Class Principal
 
       ' For a 4 % rate, year 2 energy is weighted by 1.04^-2 ≈ 0.925.
       Valeur_Actualisee_Energie(i) = (Resultat.Energie_solaire_Utile(11) * ((1 + (Project.DonneesEco.TauxActualisation / 100)) ^ (-i)))
-      Annuite(i) = Fonds_Emprunte * ((1 + (Project.DonneesEco.TauxActualisation / 100)) ^ (-i))
+      Annuite(i) = Remboursement_Annuel * ((1 + (Project.DonneesEco.TauxActualisation / 100)) ^ (-i))
 
 
       ' Electricity escalates by AugmPrixElec, while maintenance, land and insurance escalate by
