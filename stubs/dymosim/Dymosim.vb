@@ -1,5 +1,5 @@
 ' Plain stand-in for the compiled simulation model dymosim.exe, which cannot be had on these
-' machines. OCaSim (Principal.12.vb, CalculsDymola) starts it with the working directory set to
+' machines. OCaSim (Principal_Calcul.vb, CalculsDymola) starts it with the working directory set to
 ' Calcul\. It reads dsin.txt, meteo3.txt and Besoin.txt from there, simulates the year with the
 ' plain energy balance of Modele.vb and writes PerformanceSysteme.txt for
 ' Affichage_resultats_DYMOLA. Exit code 0 on success, 1 when an input file is missing, 2 when an
