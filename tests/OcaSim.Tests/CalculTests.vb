@@ -1,5 +1,6 @@
 ''' <summary>
-''' "Lancement du Calcul", onglet économique et "Export Résultat en XML", depuis le formulaire du programme, sur la météo livrée et un fichier besoin écrit ici.
+''' "Lancement du Calcul", onglet économique et "Export Résultat en XML", depuis le formulaire du
+''' programme, sur la météo livrée et un fichier besoin écrit ici.
 ''' </summary>
 Public Class CalculTests
 
