@@ -242,6 +242,8 @@ Partial Public Class Principal
     Dim UpDate_Onglet_Info As Boolean
     Dim ChangeBallon As Boolean
     Dim ChangeCapteur As Boolean
+    ' Capteur shown in the boxes: its edits are saved there even after the combo has moved on.
+    Dim IndexCapteurAffiche As Integer
 
     ''' <summary>
     ''' Before any dialog has been shown this holds DialogResult.None, whose value is 0, not Cancel.

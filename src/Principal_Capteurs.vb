@@ -40,6 +40,7 @@ Partial Public Class Principal
     Private Sub Affichage_Caracteristiques_Capteur()
         ' The combo and Capteurs must list items in the same order, since the combo index is used
         ' directly as the list index.
+        IndexCapteurAffiche = ComboCapteur.SelectedIndex
         TextFabricant.Text = Capteurs(ComboCapteur.SelectedIndex).Fabricant
         TextModele.Text = Capteurs(ComboCapteur.SelectedIndex).NomProduit
         TextTypeCapteur.Text = Capteurs(ComboCapteur.SelectedIndex).TypeCapteur
@@ -86,26 +87,26 @@ Partial Public Class Principal
         'Enregistrer le capteur existant modifié
         Result = MessageBox.Show("Etes-vous sûr d'enregistrer les modifications du capteur existant ?", "Enregistrer les modifications du capteur", MessageBoxButtons.YesNo)
         If Result = DialogResult.Yes Then
-            Capteurs(ComboCapteur.SelectedIndex).Fabricant = TextFabricant.Text
-            Capteurs(ComboCapteur.SelectedIndex).NomProduit = TextModele.Text
-            Capteurs(ComboCapteur.SelectedIndex).TypeCapteur = TextTypeCapteur.Text
+            Capteurs(IndexCapteurAffiche).Fabricant = TextFabricant.Text
+            Capteurs(IndexCapteurAffiche).NomProduit = TextModele.Text
+            Capteurs(IndexCapteurAffiche).TypeCapteur = TextTypeCapteur.Text
 
             ' If a number fails to parse here, the text fields above already hold their new values
             ' in memory, but nothing is written to disk.
-            Capteurs(ComboCapteur.SelectedIndex).SHorsTout = Convert.ToSingle(TextSHT.Text)
-            Capteurs(ComboCapteur.SelectedIndex).SEntree = Convert.ToSingle(TextSE.Text)
+            Capteurs(IndexCapteurAffiche).SHorsTout = Convert.ToSingle(TextSHT.Text)
+            Capteurs(IndexCapteurAffiche).SEntree = Convert.ToSingle(TextSE.Text)
 
-            Capteurs(ComboCapteur.SelectedIndex).eta0_SE = Convert.ToSingle(TextEta0.Text)
-            Capteurs(ComboCapteur.SelectedIndex).a1_SE = Convert.ToSingle(TextA1.Text)
-            Capteurs(ComboCapteur.SelectedIndex).a2_SE = Convert.ToSingle(TextA2.Text)
-            Capteurs(ComboCapteur.SelectedIndex).C_SE = Convert.ToSingle(TextC.Text)
-            Capteurs(ComboCapteur.SelectedIndex).b0 = Convert.ToSingle(TextB0.Text)
+            Capteurs(IndexCapteurAffiche).eta0_SE = Convert.ToSingle(TextEta0.Text)
+            Capteurs(IndexCapteurAffiche).a1_SE = Convert.ToSingle(TextA1.Text)
+            Capteurs(IndexCapteurAffiche).a2_SE = Convert.ToSingle(TextA2.Text)
+            Capteurs(IndexCapteurAffiche).C_SE = Convert.ToSingle(TextC.Text)
+            Capteurs(IndexCapteurAffiche).b0 = Convert.ToSingle(TextB0.Text)
 
-            Capteurs(ComboCapteur.SelectedIndex).CertificatKeymark = TextCertifKeymark.Text
-            Capteurs(ComboCapteur.SelectedIndex).DateKeymark = TextDateCertif.Text
+            Capteurs(IndexCapteurAffiche).CertificatKeymark = TextCertifKeymark.Text
+            Capteurs(IndexCapteurAffiche).DateKeymark = TextDateCertif.Text
 
-            Capteurs(ComboCapteur.SelectedIndex).AvisTechnique = TextAvisTechnique.Text
-            Capteurs(ComboCapteur.SelectedIndex).DateAvisTechnique = TextDateAvisTech.Text
+            Capteurs(IndexCapteurAffiche).AvisTechnique = TextAvisTechnique.Text
+            Capteurs(IndexCapteurAffiche).DateAvisTechnique = TextDateAvisTech.Text
 
             'Sauvegarde de la base de Capteur
             Dim objWriter As New System.IO.StreamWriter(Directory_Data & "Capteurs.xml")
@@ -156,7 +157,8 @@ Partial Public Class Principal
 
         ComboCapteur.Items.Add(NouveauCapteur.Fabricant & " : " & NouveauCapteur.NomProduit)
         ' The new item was added last to both the list and the combo, so Count - 1 selects it and
-        ' redisplays it through SelectedIndexChanged.
+        ' redisplays it through SelectedIndexChanged. The boxes already show it.
+        IndexCapteurAffiche = Capteurs.Count - 1
         ComboCapteur.SelectedIndex = Capteurs.Count - 1
 
 

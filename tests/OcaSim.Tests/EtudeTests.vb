@@ -194,6 +194,15 @@ Public Class EtudeTests
             Assert.Equal({"Etes-vous sûr d'enregistrer les modifications du capteur existant ?"}, m)
             Assert.Contains("<Fabricant>Fabricant X</Fabricant>", File.ReadAllText(Catalogue))
 
+            ' Les modifications proposées au changement de capteur vont au capteur affiché (A), pas au nouveau choisi.
+            m = Sur(Sub()
+                f.TextModele.Text = "Modifié"
+                f.ComboCapteur.SelectedIndex = 1
+                f.ComboCapteur.SelectedIndex = 0
+            End Sub)
+            Assert.Equal(2, m.Count)
+            Assert.Equal({"Modifié", "Fabricant X"}, {f.Capteurs(0).NomProduit, f.Capteurs(1).Fabricant})
+
             Reponse = DialogResult.No
             Sur(Sub()
                 f.TextModele.Text = "Nouveau 3"
